@@ -1,0 +1,49 @@
+Imports DevComponents.DotNetBar
+Public Class Form1
+
+    Private Sub Таблица1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Таблица1BindingNavigatorSaveItem.Click
+        ' Validate first so a cell still being typed in is committed; EndEdit then pushes the
+        ' current row into the dataset, or UpdateAll would miss it.
+        Me.Validate()
+        Me.Таблица1BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.X_OfficeDataSet)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' ClearBeforeFill is set, so this replaces any rows already loaded.
+        Me.Таблица1TableAdapter.Fill(Me.X_OfficeDataSet.Таблица1)
+
+    End Sub
+
+    Private Sub LatsNameToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Me.Таблица1TableAdapter.LatsName(Me.X_OfficeDataSet.Таблица1)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+
+
+    End Sub
+
+    Private Sub FillByLatsNameToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Me.Таблица1TableAdapter.FillByLatsName(Me.X_OfficeDataSet.Таблица1)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+
+        ' Default instance: repeated clicks reuse one Form2 window.
+        Form2.Show()
+
+    End Sub
+End Class
