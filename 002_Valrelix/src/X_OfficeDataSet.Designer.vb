@@ -1060,3 +1060,159 @@ Public Class X_OfficeDataSet
         End Property
     End Class
 End Class
+
+Namespace X_OfficeDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Таблица1TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Shared ReadOnly textColumns() As String = New String() {"Фирма", "Фамилно име", "Собствено име", "Имейл адрес", "Длъжност", "Служебен телефон", "Мобилен телефон", "Номер на факс", "Адрес", "Бележки", "Прикачени файлове"}
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
+        
+        Private _commandCollection() As Global.Mono.Data.Sqlite.SqliteCommand
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.System.Configuration.ConfigurationManager.ConnectionStrings("My.MySettings.X_OfficeConnectionString").ConnectionString)
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        Private ReadOnly Property CommandCollection() As Global.Mono.Data.Sqlite.SqliteCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand() {New Global.Mono.Data.Sqlite.SqliteCommand("SELECT [ИД], [Фирма], [Фамилно име], [Собствено име], [Имейл адрес], [Длъжност], [Служебен телефон], [Мобилен телефон], [Номер на факс], [Адрес], [Бележки], [Прикачени файлове] FROM [Таблица1]", Me.Connection), Nothing}
+                    Me._commandCollection(1) = New Global.Mono.Data.Sqlite.SqliteCommand(Me._commandCollection(0).CommandText & " ORDER BY [Фамилно име]", Me.Connection)
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+            Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO [Таблица1] ([Фирма], [Фамилно име], [Собствено име], [Имейл адрес], [Длъжност], [Служебен телефон], [Мобилен телефон], [Номер на факс], [Адрес], [Бележки], [Прикачени файлове]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?); SELECT last_insert_rowid() AS [ИД]", textColumns)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = Me.NewCommand("UPDATE [Таблица1] SET [Фирма] = ?, [Фамилно име] = ?, [Собствено име] = ?, [Имейл адрес] = ?, [Длъжност] = ?, [Служебен телефон] = ?, [Мобилен телефон] = ?, [Номер на факс] = ?, [Адрес] = ?, [Бележки] = ?, [Прикачени файлове] = ? WHERE [ИД] = ?", textColumns)
+            Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM [Таблица1] WHERE [ИД] = ?", New String() {})
+            For Each command As Global.Mono.Data.Sqlite.SqliteCommand In New Global.Mono.Data.Sqlite.SqliteCommand() {Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("Original_ИД", Global.System.Data.DbType.Int32, "ИД", Global.System.Data.DataRowVersion.Original))
+            Next
+        End Sub
+        
+        Private Function NewCommand(ByVal commandText As String, ByVal sourceColumns() As String) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = New Global.Mono.Data.Sqlite.SqliteCommand(commandText, Me.Connection)
+            For Each sourceColumn As String In sourceColumns
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter(sourceColumn, Global.System.Data.DbType.String, sourceColumn))
+            Next
+            Return command
+        End Function
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As X_OfficeDataSet.Таблица1DataTable) As Integer
+            Return Me.FillWith(Me.CommandCollection(0), dataTable)
+        End Function
+        
+        Public Overridable Overloads Function FillByLatsName(ByVal dataTable As X_OfficeDataSet.Таблица1DataTable) As Integer
+            Return Me.FillWith(Me.CommandCollection(1), dataTable)
+        End Function
+        
+        Public Overridable Overloads Function LatsName(ByVal dataTable As X_OfficeDataSet.Таблица1DataTable) As Integer
+            Return Me.FillByLatsName(dataTable)
+        End Function
+        
+        Private Function FillWith(ByVal selectCommand As Global.Mono.Data.Sqlite.SqliteCommand, ByVal dataTable As X_OfficeDataSet.Таблица1DataTable) As Integer
+            Me.Adapter.SelectCommand = selectCommand
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property Таблица1TableAdapter() As Таблица1TableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        '''<summary>
+        '''Update all changes to the dataset, in the order that UpdateOrder names, in one transaction.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As X_OfficeDataSet) As Integer
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim states() As Global.System.Data.DataViewRowState = New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                states(0) = Global.System.Data.DataViewRowState.ModifiedCurrent
+                states(1) = Global.System.Data.DataViewRowState.Added
+            End If
+            Dim backupDataSet As Global.System.Data.DataSet = Nothing
+            If Me.BackupDataSetBeforeUpdate Then
+                backupDataSet = dataSet.Copy
+            End If
+            Dim workConnection As Global.Mono.Data.Sqlite.SqliteConnection = Me.Таблица1TableAdapter.Connection
+            workConnection.Open
+            Dim workTransaction As Global.System.Data.Common.DbTransaction = workConnection.BeginTransaction
+            Dim result As Integer = 0
+            Try
+                For Each state As Global.System.Data.DataViewRowState In states
+                    result = (result + Me.Таблица1TableAdapter.Update(dataSet.Таблица1.Select(Nothing, Nothing, state)))
+                Next
+                workTransaction.Commit
+            Catch
+                workTransaction.Rollback
+                If Me.BackupDataSetBeforeUpdate Then
+                    dataSet.Clear
+                    dataSet.Merge(backupDataSet)
+                End If
+                Throw
+            Finally
+                workConnection.Close
+            End Try
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

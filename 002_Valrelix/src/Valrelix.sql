@@ -1,0 +1,4 @@
+CREATE TABLE [Passwords] (
+    [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [Password] TEXT
+);
