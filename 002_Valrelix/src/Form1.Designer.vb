@@ -55,6 +55,8 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.LatsNameToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.FillByLatsNameToolStripButton = New System.Windows.Forms.ToolStripButton()
         CType(Me.X_OfficeDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Таблица1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Таблица1BindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -88,7 +90,7 @@ Partial Class Form1
         Me.Таблица1BindingNavigator.BindingSource = Me.Таблица1BindingSource
         Me.Таблица1BindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.Таблица1BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
-        Me.Таблица1BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Таблица1BindingNavigatorSaveItem, Me.ToolStripButton1})
+        Me.Таблица1BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Таблица1BindingNavigatorSaveItem, Me.ToolStripButton1, Me.LatsNameToolStripButton, Me.FillByLatsNameToolStripButton})
         Me.Таблица1BindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.Таблица1BindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.Таблица1BindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -195,6 +197,9 @@ Partial Class Form1
         '
         'Таблица1DataGridView
         '
+        'Mono's DataGridView loses the rows of a fill, and fails on "Add new" in an empty grid, while it
+        'shows a row for new records; new records come from the navigator's "Add new".
+        Me.Таблица1DataGridView.AllowUserToAddRows = False
         Me.Таблица1DataGridView.AutoGenerateColumns = False
         Me.Таблица1DataGridView.BackgroundColor = System.Drawing.SystemColors.ButtonHighlight
         Me.Таблица1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -288,6 +293,20 @@ Partial Class Form1
         Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
         Me.ToolStripButton1.Text = "Add Password"
         '
+        'LatsNameToolStripButton
+        '
+        Me.LatsNameToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.LatsNameToolStripButton.Name = "LatsNameToolStripButton"
+        Me.LatsNameToolStripButton.Size = New System.Drawing.Size(58, 22)
+        Me.LatsNameToolStripButton.Text = "LatsName"
+        '
+        'FillByLatsNameToolStripButton
+        '
+        Me.FillByLatsNameToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.FillByLatsNameToolStripButton.Name = "FillByLatsNameToolStripButton"
+        Me.FillByLatsNameToolStripButton.Size = New System.Drawing.Size(91, 22)
+        Me.FillByLatsNameToolStripButton.Text = "FillByLatsName"
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -339,5 +358,7 @@ Partial Class Form1
     Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LatsNameToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FillByLatsNameToolStripButton As System.Windows.Forms.ToolStripButton
 
 End Class
