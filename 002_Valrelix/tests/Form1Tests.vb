@@ -23,9 +23,9 @@ Public Class Form1Tests
         CType(form.Controls.Find("Таблица1BindingNavigator", True)(0), BindingNavigator).Items(item).PerformClick()
     End Sub
 
-    ' The last names and firms that the grid shows, row by row, without its row for new records.
+    ' The last names and firms that the grid shows, row by row.
     Private Shared Function Shown(ByVal form As Form) As List(Of String)
-        Return Grid(form).Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) CStr(row.Cells(2).Value & "|" & row.Cells(1).Value)).ToList()
+        Return Grid(form).Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(2).Value & "|" & row.Cells(1).Value)).ToList()
     End Function
 
     <Fact>
@@ -57,6 +57,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub Save_GivesAnAddedRowTheDatabaseИД_SoItCanBeEditedAndSavedAgain()
         TestDatabase.Create()
+        ' ИД 1 is taken and gone, so the database gives the next record 2.
         TestDatabase.AddContact("Acme", "Петров")
         TestDatabase.Execute(TestDatabase.XOffice, "DELETE FROM [Таблица1]")
         Using form As Valrelix.Form1 = Open()
