@@ -5,8 +5,14 @@ Public Class Form1
         ' Validate first so a cell still being typed in is committed; EndEdit then pushes the
         ' current row into the dataset, or UpdateAll would miss it.
         Me.Validate()
+        ' Mono's Validate commits no cell: the grid ends its edit itself.
+        Me.Таблица1DataGridView.EndEdit()
         Me.Таблица1BindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.X_OfficeDataSet)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.X_OfficeDataSet)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

@@ -1111,6 +1111,7 @@ Namespace X_OfficeDataSetTableAdapters
         
         Private Sub InitAdapter()
             Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+            Me._adapter.AcceptChangesDuringUpdate = false
             Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO [Таблица1] ([Фирма], [Фамилно име], [Собствено име], [Имейл адрес], [Длъжност], [Служебен телефон], [Мобилен телефон], [Номер на факс], [Адрес], [Бележки], [Прикачени файлове]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?); SELECT last_insert_rowid() AS [ИД]", textColumns)
             Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = Me.NewCommand("UPDATE [Таблица1] SET [Фирма] = ?, [Фамилно име] = ?, [Собствено име] = ?, [Имейл адрес] = ?, [Длъжност] = ?, [Служебен телефон] = ?, [Мобилен телефон] = ?, [Номер на факс] = ?, [Адрес] = ?, [Бележки] = ?, [Прикачени файлове] = ? WHERE [ИД] = ?", textColumns)
@@ -1187,16 +1188,33 @@ Namespace X_OfficeDataSetTableAdapters
             workConnection.Open
             Dim workTransaction As Global.System.Data.Common.DbTransaction = workConnection.BeginTransaction
             Dim result As Integer = 0
+            ' The rows of each state are taken before any is saved: an inserted row that takes its ИД reads as modified.
+            Dim rowsInOrder As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow()) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow())()
+            For Each state As Global.System.Data.DataViewRowState In states
+                rowsInOrder.Add(dataSet.Таблица1.Select(Nothing, Nothing, state))
+            Next
             Try
-                For Each state As Global.System.Data.DataViewRowState In states
-                    result = (result + Me.Таблица1TableAdapter.Update(dataSet.Таблица1.Select(Nothing, Nothing, state)))
+                For Each rows() As Global.System.Data.DataRow In rowsInOrder
+                    result = (result + Me.Таблица1TableAdapter.Update(rows))
                 Next
                 workTransaction.Commit
+                ' The rows count as saved only once the transaction holds them.
+                For Each rows() As Global.System.Data.DataRow In rowsInOrder
+                    For Each row As Global.System.Data.DataRow In rows
+                        row.AcceptChanges
+                    Next
+                Next
             Catch
                 workTransaction.Rollback
                 If Me.BackupDataSetBeforeUpdate Then
                     dataSet.Clear
                     dataSet.Merge(backupDataSet)
+                Else
+                    ' The rolled back inserts are new rows again, for the next save.
+                    For Each row As Global.System.Data.DataRow In rowsInOrder(Global.System.Array.IndexOf(states, Global.System.Data.DataViewRowState.Added))
+                        row.AcceptChanges
+                        row.SetAdded
+                    Next
                 End If
                 Throw
             Finally

@@ -13,10 +13,11 @@ Public Class Form1Tests
         Return CType(form.Controls.Find("Таблица1DataGridView", True)(0), DataGridView)
     End Function
 
-    ' Types a value into a cell of the grid, as a user who clicks into it.
+    ' Types a value into a cell of the grid, as a user who clicks into it; the cell stays in edit until the user moves on.
     Private Shared Sub Type(ByVal form As Form, ByVal row As Integer, ByVal column As Integer, ByVal value As String)
         Grid(form).CurrentCell = Grid(form).Rows(row).Cells(column)
-        Grid(form).CurrentCell.Value = value
+        Grid(form).BeginEdit(True)
+        Grid(form).EditingControl.Text = value
     End Sub
 
     Private Shared Sub Click(ByVal form As Form, ByVal item As String)
@@ -86,7 +87,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Save_ThatFailsPartWay_WritesNone()
+    Public Sub Save_ThatFailsPartWay_WritesNone_AndTheNextSaveWritesAll()
         TestDatabase.Create()
         TestDatabase.AddContact("Acme", "Петров")
         Using form As Valrelix.Form1 = Open()
@@ -94,9 +95,13 @@ Public Class Form1Tests
             Type(form, 1, 2, "Стоянов")
             Type(form, 0, 1, "Acme Ltd")
             TestDatabase.Execute(TestDatabase.XOffice, "DELETE FROM [Таблица1]")
-            Assert.Throws(Of DBConcurrencyException)(Sub() Click(form, "Таблица1BindingNavigatorSaveItem"))
+            Assert.Equal(1, TestDatabase.ClosingMessages(Sub() Click(form, "Таблица1BindingNavigatorSaveItem")))
+            Assert.Empty(TestDatabase.Query(TestDatabase.XOffice, "SELECT * FROM [Таблица1]"))
+            ' With the contact back, the next save writes the edit and the new contact both.
+            TestDatabase.Execute(TestDatabase.XOffice, "INSERT INTO [Таблица1] ([ИД], [Фирма], [Фамилно име]) VALUES (1, ?, ?)", "Acme", "Петров")
+            Click(form, "Таблица1BindingNavigatorSaveItem")
         End Using
-        Assert.Empty(TestDatabase.Query(TestDatabase.XOffice, "SELECT * FROM [Таблица1]"))
+        Assert.Equal({"1|Acme Ltd|Петров", "2||Стоянов"}, TestDatabase.Query(TestDatabase.XOffice, "SELECT [ИД], [Фирма], [Фамилно име] FROM [Таблица1] ORDER BY [ИД]"))
     End Sub
 
     <Theory>

@@ -17,17 +17,7 @@ Public Class Form2Tests
                     add.PerformClick()
                     Assert.Equal("", box.Text)
                 Next
-                Dim messages As Integer = 0
-                Using closer As New Timer With {.Interval = 100, .Enabled = True}
-                    AddHandler closer.Tick, Sub()
-                                                For Each message As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form AndAlso f IsNot window).ToArray()
-                                                    messages += 1
-                                                    message.Close()
-                                                Next
-                                            End Sub
-                    add.PerformClick()
-                End Using
-                Assert.Equal(1, messages)
+                Assert.Equal(1, TestDatabase.ClosingMessages(AddressOf add.PerformClick))
             End Using
         End Using
         Assert.Equal({"1|first secret", "2|second secret"}, TestDatabase.Query(TestDatabase.Valrelix, "SELECT [ID], [Password] FROM [Passwords] ORDER BY [ID]"))

@@ -41,6 +41,22 @@ Friend Module TestDatabase
         Return rows
     End Function
 
+    ' Runs a click, closes each message box that it shows, and tells how many it closed.
+    Friend Function ClosingMessages(ByVal click As Action) As Integer
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Dim messages As Integer = 0
+        Using closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        For Each message As Form In Application.OpenForms.Cast(Of Form)().Except(before).ToArray()
+                                            messages += 1
+                                            message.Close()
+                                        Next
+                                    End Sub
+            click()
+        End Using
+        Return messages
+    End Function
+
     Private Function Open(ByVal database As String) As SqliteConnection
         Dim connection As New SqliteConnection(ConfigurationManager.ConnectionStrings(database).ConnectionString)
         connection.Open()
