@@ -54,7 +54,7 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.AddPasswordToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.LatsNameToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.FillByLatsNameToolStripButton = New System.Windows.Forms.ToolStripButton()
         CType(Me.X_OfficeDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -90,7 +90,7 @@ Partial Class Form1
         Me.Таблица1BindingNavigator.BindingSource = Me.Таблица1BindingSource
         Me.Таблица1BindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.Таблица1BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
-        Me.Таблица1BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Таблица1BindingNavigatorSaveItem, Me.ToolStripButton1, Me.LatsNameToolStripButton, Me.FillByLatsNameToolStripButton})
+        Me.Таблица1BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Таблица1BindingNavigatorSaveItem, Me.AddPasswordToolStripButton, Me.LatsNameToolStripButton, Me.FillByLatsNameToolStripButton})
         Me.Таблица1BindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.Таблица1BindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.Таблица1BindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -284,14 +284,14 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn12.HeaderText = "Прикачени файлове"
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         '
-        'ToolStripButton1
+        'AddPasswordToolStripButton
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton1.Text = "Add Password"
+        Me.AddPasswordToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.AddPasswordToolStripButton.Image = CType(resources.GetObject("AddPasswordToolStripButton.Image"), System.Drawing.Image)
+        Me.AddPasswordToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.AddPasswordToolStripButton.Name = "AddPasswordToolStripButton"
+        Me.AddPasswordToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.AddPasswordToolStripButton.Text = "Add Password"
         '
         'LatsNameToolStripButton
         '
@@ -357,7 +357,7 @@ Partial Class Form1
     Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AddPasswordToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents LatsNameToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FillByLatsNameToolStripButton As System.Windows.Forms.ToolStripButton
 

@@ -69,7 +69,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles AddPasswordToolStripButton.Click
 
         ' Default instance: repeated clicks reuse one Form2 window.
         Form2.Show()
